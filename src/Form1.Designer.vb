@@ -154,6 +154,7 @@ Partial Class Form1
         'TextBoxfr
         '
         Me.TextBoxfr.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.TextBoxfr.ContextMenu = Nothing
         Me.TextBoxfr.Location = New System.Drawing.Point(77, 35)
         Me.TextBoxfr.Name = "TextBoxfr"
         Me.TextBoxfr.Size = New System.Drawing.Size(62, 20)

@@ -93,6 +93,7 @@ Partial Class Form_Bal
         'TextBoxwd
         '
         Me.TextBoxwd.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.TextBoxwd.ContextMenu = Nothing
         Me.TextBoxwd.Location = New System.Drawing.Point(160, 39)
         Me.TextBoxwd.Name = "TextBoxwd"
         Me.TextBoxwd.Size = New System.Drawing.Size(69, 20)
