@@ -479,6 +479,10 @@ get_fin:
         If GroupBoxUser.Visible Then Exit Sub
         If e.Button <> System.Windows.Forms.MouseButtons.Right Then Exit Sub
         dlg = Form_Bal.ShowDialog(Me)
+        If dlg = Windows.Forms.DialogResult.OK Then
+            TextBoxlineimp.Text = Math.Round(Form_Bal.Z, 1).ToString
+            If Form_Bal.vf > 0 Then TextBoxvf.Text = Form_Bal.vf.ToString
+        End If
     End Sub
 
     Private Sub ContextMenuStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ContextMenuStrip1.ItemClicked
