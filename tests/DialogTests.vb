@@ -2,13 +2,7 @@
 ''' The three dialogs, opened by right clicks on the main window's boxes.
 ''' </summary>
 Public Class DialogTests
-    Implements IDisposable
-
-    Private ReadOnly f As Form1 = OpenMain()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
-    End Sub
+    Inherits WindowTest
 
     <Fact>
     Sub VfDialogMeasuresLossAndVf_AndItsSaveReachesTheMainWindowThroughLoad()

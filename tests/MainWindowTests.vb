@@ -2,13 +2,7 @@
 ''' The main window's jobs, run on the shipped data files as the program starts them.
 ''' </summary>
 Public Class MainWindowTests
-    Implements IDisposable
-
-    Private ReadOnly f As Form1 = OpenMain()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        CloseAll()
-    End Sub
+    Inherits WindowTest
 
     <Fact>
     Sub StartListsThePresetsThenUserLoadSave_AndAPresetFillsTheLine()

@@ -77,3 +77,16 @@ Friend Module Ui
         Return Val(line.Substring(label.Length + 1))
     End Function
 End Module
+
+''' <summary>
+''' A test on a fresh main window, closed with its dialogs afterwards.
+''' </summary>
+Public MustInherit Class WindowTest
+    Implements IDisposable
+
+    Protected ReadOnly f As Form1 = OpenMain()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
