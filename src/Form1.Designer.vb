@@ -430,7 +430,6 @@ Partial Class Form1
         Me.Controls.Add(Me.TextBoxlineimp)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
-        Me.MaximumSize = New System.Drawing.Size(532, 239)
         Me.Name = "Form1"
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
         Me.Text = "lineZcalc 2.00"
