@@ -3,7 +3,7 @@ Module complex
         Friend Real As Single
         Friend Imaginary As Single
         ''' <summary>
-        ''' Shared by every value. Division and csqrt set it, and nothing in this module clears it.
+        ''' Shared by every value. Division sets it, and nothing in this module clears it.
         ''' </summary>
         Friend Shared ierr As Boolean
         Friend Sub New(ByVal fReal As Single, ByVal fImaginary As Single)
@@ -93,9 +93,9 @@ Module complex
     End Function
     Friend Function csqrt(ByVal k As ccomplex) As ccomplex
         Dim cmodul As Single
-        ' Any input with a zero imaginary part returns 0 and sets ierr. This guard also keeps the
-        ' sign term below from dividing by zero.
-        If k.Imaginary = 0 Then ccomplex.ierr = True : Return New ccomplex(0, 0)
+        ' A real input has a real root, or an imaginary one when negative. This guard also keeps
+        ' the sign term below from dividing by zero.
+        If k.Imaginary = 0 Then Return If(k.Real < 0, New ccomplex(0, Math.Sqrt(-k.Real)), New ccomplex(Math.Sqrt(k.Real), 0))
         cmodul = modl(k)
         ' Half-angle root, with the imaginary part's sign taken from k: sqrt(3+4j) has |k| = 5,
         ' giving 2+1j.

@@ -63,6 +63,8 @@ Public Class RuleTests
         Assert.Equal(New complex.ccomplex(0, -1), 1.0F / New complex.ccomplex(0, 1))
         Assert.Equal(New complex.ccomplex(2, 1), complex.csqrt(b))
         Assert.Equal(New complex.ccomplex(2, -1), complex.csqrt(New complex.ccomplex(3, -4)))
+        Assert.Equal(New complex.ccomplex(2, 0), complex.csqrt(New complex.ccomplex(4, 0)))
+        Assert.Equal(New complex.ccomplex(0, 2), complex.csqrt(New complex.ccomplex(-4, 0)))
         Assert.Equal(5.0F, complex.modl(b))
         Assert.False(complex.ccomplex.ierr)
     End Sub
@@ -73,10 +75,6 @@ Public Class RuleTests
         Assert.Equal(New complex.ccomplex(1000000.0F, 1000000.0F), New complex.ccomplex(1, 1) / New complex.ccomplex(0, 0))
         Assert.True(complex.ccomplex.ierr)
         Dim fine = New complex.ccomplex(1, 1) / New complex.ccomplex(1, 0)
-        Assert.True(complex.ccomplex.ierr)
-
-        complex.ccomplex.ierr = False
-        Assert.Equal(New complex.ccomplex(0, 0), complex.csqrt(New complex.ccomplex(4, 0)))
         Assert.True(complex.ccomplex.ierr)
     End Sub
 
