@@ -182,7 +182,7 @@ Public Class Form_FDlen
         Dim t As Single
         ' d is rebuilt from mmin plus u steps on every pass rather than accumulated, so Single
         ' rounding does not drift. For example, mmin 10 with a 0.5 step gives 12 at u=4.
-        Do While d <= mmax
+        Do While mmin + u * ftstep <= mmax
             d = mmin + u * ftstep
             Dim dmatch(12) As String
             count = 0

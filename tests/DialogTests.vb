@@ -32,19 +32,7 @@ Public Class DialogTests
     Sub FeederDialogListsLengthsForAnAntenna_ThenItsPointsFillFreqRAndX()
         f.ComboBox1.SelectedItem = "600 ohm open wire"
         f.RadioButtoninput.Checked = True
-        Dim listing As String
-        WhenOpen(Sub()
-                     Dim d = My.Forms.Form_FDlen
-                     Pick(d.ContextMenuStrip1.Items(0))
-                     WhenOpen(Sub()
-                                  Dim t = Application.OpenForms.OfType(Of Form_Text).Single
-                                  listing = t.TextBox1.Text
-                                  t.Close()
-                              End Sub)
-                     d.Button1.PerformClick()
-                     d.Button3.PerformClick()
-                 End Sub)
-        RightClick(f.TextBoxllen)
+        Dim listing = FeederListing(f, Sub(d) Return)
         Assert.StartsWith("# 2x20m doublet" & vbCrLf & "600 ohm line 0.95 ", listing)
         Assert.Contains(" 4 # 2x20m doublet, feeder 10.4 m" & vbCrLf & "  3.6) Rin 156 Xin 661 (679 ohms) loss=0.08dB", listing)
         Assert.EndsWith("max 16 " & vbCrLf, listing)
@@ -56,6 +44,10 @@ Public Class DialogTests
         Pick(points(2))
         Assert.Equal({"10.1", "95", "-310"}, {f.TextBoxfr.Text, f.TextBoxr.Text, f.TextBoxX.Text})
         Assert.True(f.RadioButtonload.Checked)
+
+        listing = FeederListing(f, Sub(d) d.TextBox1maxlen.Text = "10.3")
+        Assert.Contains(", feeder 10.3 m", listing)
+        Assert.DoesNotContain(", feeder 10.4 m", listing)
     End Sub
 
     <Fact>

@@ -70,6 +70,28 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' Opens the feeder dialog, picks its first antenna, lets setUp change its boxes, then returns
+    ''' what Go lists and closes the dialog with OK.
+    ''' </summary>
+    Function FeederListing(f As Form1, setUp As Action(Of Form_FDlen)) As String
+        Dim listing As String
+        WhenOpen(Sub()
+                     Dim d = My.Forms.Form_FDlen
+                     Pick(d.ContextMenuStrip1.Items(0))
+                     setUp(d)
+                     WhenOpen(Sub()
+                                  Dim t = Application.OpenForms.OfType(Of Form_Text).Single
+                                  listing = t.TextBox1.Text
+                                  t.Close()
+                              End Sub)
+                     d.Button1.PerformClick()
+                     d.Button3.PerformClick()
+                 End Sub)
+        RightClick(f.TextBoxllen)
+        Return listing
+    End Function
+
+    ''' <summary>
     ''' The value after the label on the line of TextBox8 that starts with it.
     ''' </summary>
     Function Result(f As Form1, label As String) As Double
