@@ -400,11 +400,11 @@ get_fin:
             Try
                 ' Relies on the combo index matching detcol order.
                 Dim d As fread.detcable = fread.detcol(ix)
-                TextBox1Mhz.Text = d.ml1.ToString
-                TextBox10Mhz.Text = d.ml10.ToString
-                TextBox100Mhz.Text = d.ml100.ToString
-                TextBoxvf.Text = d.vf.ToString
-                TextBoxlineimp.Text = d.z.ToString
+                TextBox1Mhz.Text = d.ml1.ToString(CultureInfo.InvariantCulture)
+                TextBox10Mhz.Text = d.ml10.ToString(CultureInfo.InvariantCulture)
+                TextBox100Mhz.Text = d.ml100.ToString(CultureInfo.InvariantCulture)
+                TextBoxvf.Text = d.vf.ToString(CultureInfo.InvariantCulture)
+                TextBoxlineimp.Text = d.z.ToString(CultureInfo.InvariantCulture)
                 Label10.Text = "Cable"
                 ' During startup didread is still False, so the initial selection is not written
                 ' back to the settings.
@@ -480,8 +480,8 @@ get_fin:
         If e.Button <> System.Windows.Forms.MouseButtons.Right Then Exit Sub
         dlg = Form_Bal.ShowDialog(Me)
         If dlg = Windows.Forms.DialogResult.OK Then
-            TextBoxlineimp.Text = Math.Round(Form_Bal.Z, 1).ToString
-            If Form_Bal.vf > 0 Then TextBoxvf.Text = Form_Bal.vf.ToString
+            TextBoxlineimp.Text = Math.Round(Form_Bal.Z, 1).ToString(CultureInfo.InvariantCulture)
+            If Form_Bal.vf > 0 Then TextBoxvf.Text = Form_Bal.vf.ToString(CultureInfo.InvariantCulture)
         End If
     End Sub
 
@@ -497,9 +497,9 @@ get_fin:
                     If Not IsNothing(ae) Then
                         If iret > ae.cnt Then Exit Sub
                         Dim z As fread.zline = ae.zlinez(iret)
-                        TextBoxfr.Text = z.f.ToString
-                        TextBoxr.Text = z.r.ToString
-                        TextBoxX.Text = z.z.ToString
+                        TextBoxfr.Text = z.f.ToString(CultureInfo.InvariantCulture)
+                        TextBoxr.Text = z.r.ToString(CultureInfo.InvariantCulture)
+                        TextBoxX.Text = z.z.ToString(CultureInfo.InvariantCulture)
                         If GroupBoxUser.Visible Then
                             GroupBoxUser.Text = Val(TextBoxfr.Text).ToString + "Mhz"
                             Label10.Text = ""

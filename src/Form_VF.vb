@@ -207,7 +207,7 @@ bye:
             Next
         Next
         If nh = 1 Then
-            TextBox2vf.Text = vfx.ToString
+            TextBox2vf.Text = vfx.ToString(CultureInfo.InvariantCulture)
             GroupBoxSave.Visible = True
             Exit Sub
         End If
@@ -233,11 +233,11 @@ bye:
 
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
         Dim zs As Single
-        ' The saved impedance is the geometric mean of the two calculated real parts, read back
-        ' from their text boxes.
-        zs = CSng(Val(TextBoxhcr.Text) * Val(TextBoxlcr.Text))
-        My.Settings.dz = Math.Sqrt(zs).ToString()
-        My.Settings.dVF = Val(TextBox2vf.Text).ToString
+        ' The saved impedance is the geometric mean of the two calculated real parts. Both values
+        ' are saved with a "." decimal point, which is what Val reads back.
+        zs = hreal * lreal
+        My.Settings.dz = Math.Sqrt(zs).ToString(CultureInfo.InvariantCulture)
+        My.Settings.dVF = Val(TextBox2vf.Text).ToString(CultureInfo.InvariantCulture)
     End Sub
 
 

@@ -51,6 +51,46 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Sub InACommaLocaleNumbersPutIntoBoxesReadBackWhole()
+        Dim was = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            f.ComboBox1.SelectedIndex = 2
+            f.ButtonCalc.PerformClick()
+            Assert.Equal("Rin", f.TextBox8.Lines(0).Split(" "c)(0))
+
+            WhenOpen(Sub()
+                         My.Forms.Form_Bal.Button1.PerformClick()
+                         My.Forms.Form_Bal.Button2.PerformClick()
+                     End Sub)
+            RightClick(f.TextBoxlineimp)
+            Assert.Equal("0.97", f.TextBoxvf.Text)
+
+            WhenOpen(Sub()
+                         Dim v = My.Forms.Form_VF
+                         v.Buttonhi.PerformClick()
+                         v.Buttonlo.PerformClick()
+                         v.ButtonTry.PerformClick()
+                         v.ButtonSave.PerformClick()
+                         v.Button1.PerformClick()
+                     End Sub)
+            RightClick(f.TextBoxvf)
+            Assert.Equal(0.6511, Val(My.Settings.dVF), 4)
+            Assert.Equal(51.71, Val(My.Settings.dz), 2)
+
+            WhenOpen(Sub()
+                         Pick(My.Forms.Form_FDlen.ContextMenuStrip1.Items(0))
+                         My.Forms.Form_FDlen.Button3.PerformClick()
+                     End Sub)
+            RightClick(f.TextBoxllen)
+            Pick(f.TextBoxfr.ContextMenuStrip.Items(2))
+            Assert.Equal("10.1", f.TextBoxfr.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = was
+        End Try
+    End Sub
+
+    <Fact>
     Sub FeederDialogWithCriteriaNothingMeetsListsNothing()
         Dim shown As String()
         WhenOpen(Sub()
