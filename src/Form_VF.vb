@@ -33,6 +33,7 @@ Public Class Form_VF
         If frh < 1 Or lngh < 5 Or frh > 5000 Then
             LabelErr.Visible = True
             lp100ftH = 0
+            GroupBox9.Visible = False
             Exit Sub
         End If
         Zsc_r = CSng(Val(TextBoxhsr.Text))
@@ -53,6 +54,7 @@ Public Class Form_VF
         If ccomplex.ierr Then
             TextBoxylH.Text = "Error"
             lp100ftH = 0
+            GroupBox9.Visible = False
             Exit Sub
         End If
         TextBoxylH.Text = YL.ToString
@@ -76,6 +78,7 @@ Public Class Form_VF
         If frl < 1 Or lngl < 5 Or frl > 5000 Then
             lp100ftL = 0
             LabelErr.Visible = True
+            GroupBox9.Visible = False
             Exit Sub
         End If
         Zsc_r = CSng(Val(TextBoxlsr.Text))
@@ -94,6 +97,7 @@ Public Class Form_VF
         If ccomplex.ierr Then
             TextBoxylL.Text = "Error"
             lp100ftL = 0
+            GroupBox9.Visible = False
             Exit Sub
         End If
         TextBoxylL.Text = YL.ToString
