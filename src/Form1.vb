@@ -398,8 +398,8 @@ get_fin:
             Label10.Text = ""
         Else
             Try
-                ' Relies on the combo index matching detcol order.
-                Dim d As fread.detcable = fread.detcol(ix)
+                ' Found by name, as presets named like a command entry are left out of the combo.
+                Dim d As fread.detcable = fread.detcol.Find(Function(c) c.part = cb.Items(ix).ToString)
                 TextBox1Mhz.Text = d.ml1.ToString(CultureInfo.InvariantCulture)
                 TextBox10Mhz.Text = d.ml10.ToString(CultureInfo.InvariantCulture)
                 TextBox100Mhz.Text = d.ml100.ToString(CultureInfo.InvariantCulture)
