@@ -57,7 +57,7 @@ Public Class DialogTests
         Try
             f.ComboBox1.SelectedIndex = 2
             f.ButtonCalc.PerformClick()
-            Assert.Equal("Rin", f.TextBox8.Lines(0).Split(" "c)(0))
+            Assert.StartsWith("Rin ", f.TextBox8.Text)
 
             WhenOpen(Sub()
                          My.Forms.Form_Bal.Button1.PerformClick()
