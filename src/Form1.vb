@@ -8,7 +8,7 @@ Public Class Form1
     Private didread As Boolean = False
     Private lastd As fread.detcable
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc.Click
+    Private Sub ButtonCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalc.Click
         Dim r, x, f, llen, ZL As Single
         Dim error_occured As Boolean
         Dim totalloss As Single

@@ -20,7 +20,7 @@ Public Class Form_Bal
     ' Only defined for a >= 1; smaller values give NaN.
     Return Math.Log(a + Math.Sqrt(a * a - 1))
   End Function
-  Private Sub Form2_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+  Private Sub Form_Bal_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
     Z = 0 'flag routine for form being used in balanced mode(or next time use a real variable)
     If TextBoxvf.Text = "" Then Me.TextBoxvf.Text = "0.97" 'used to set sensible default if changing to balanced mode
   End Sub

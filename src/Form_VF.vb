@@ -66,7 +66,7 @@ Public Class Form_VF
         Label1lossh.Text = Math.Round(lp100ftH, 2).ToString + "dB /100ft"
         chk()
     End Sub
-    Private Sub Buttonhlo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonlo.Click
+    Private Sub Buttonlo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonlo.Click
         Dim Zo, Zsc As ccomplex
         Dim Zo_r, Zo_x, Zsc_r, Zsc_x As Single
         Dim Zc, Ygam As ccomplex
@@ -245,7 +245,7 @@ bye:
     End Sub
 
 
-    Private Sub Form5_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub Form_VF_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         TextBox1.Clear()
         TextBox2vf.Text = ""
         GroupBoxSave.Visible = False
