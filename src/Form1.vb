@@ -300,7 +300,7 @@ next_section:
     ''' </summary>
     Private Function getlen(ByRef tb As TextBox, ByRef lb As Label) As Single
         Dim it As String
-        Dim feet, metres, mlen As Integer
+        Dim apos, fpos, mpos As Integer
         Dim slen As Single
 
         it = tb.Text.Trim.ToLower
@@ -310,34 +310,34 @@ next_section:
             tb.Text = "0"
             Return 0.0F
         End If
-        feet = it.IndexOf("'")
-        metres = it.IndexOf("f")
-        mlen = it.IndexOf("m")
+        apos = it.IndexOf("'")
+        fpos = it.IndexOf("f")
+        mpos = it.IndexOf("m")
 
-        If feet < 0 And metres < 0 And mlen < 0 Then
+        If apos < 0 And fpos < 0 And mpos < 0 Then
             slen = Val(it)
             If slen > 0 Then GoTo get_fin
             GoTo end_error
         End If
 
-        If feet > 0 And metres < 0 And mlen < 0 Then
-            tb.Text = Mid(it, 1, feet).Trim ' do not read any further than '
+        If apos > 0 And fpos < 0 And mpos < 0 Then
+            tb.Text = Mid(it, 1, apos).Trim ' do not read any further than '
             slen = Val(tb.Text)
             If slen <= 0 Then GoTo end_error
             lb.Text = "feet"
             GoTo get_fin
         End If
 
-        If feet < 0 And metres > 0 And mlen < 0 Then
-            tb.Text = Mid(it, 1, metres).Trim
+        If apos < 0 And fpos > 0 And mpos < 0 Then
+            tb.Text = Mid(it, 1, fpos).Trim
             slen = Val(tb.Text)
             If slen <= 0 Then GoTo end_error
             lb.Text = "feet"
             GoTo get_fin
         End If
 
-        If feet < 0 And metres < 0 And mlen > 0 Then
-            tb.Text = Mid(it, 1, mlen).Trim
+        If apos < 0 And fpos < 0 And mpos > 0 Then
+            tb.Text = Mid(it, 1, mpos).Trim
             slen = Val(tb.Text)
             If slen <= 0 Then GoTo end_error
             lb.Text = "metres"
@@ -348,7 +348,7 @@ end_error:
         tb.Text = "Error"
         Return -1.0F
 
-' Metres are turned into feet for the solver, e.g. 30.48 m / 0.3048 = 100 feet.
+' Metres are turned into apos for the solver, e.g. 30.48 m / 0.3048 = 100 apos.
 get_fin:
         If lb.Text = "metres" Then
             slen = slen / 0.3048  '1 foot = 0.3048 metres

@@ -161,11 +161,11 @@ Public Class Form_FDlen
         Dim re, x As Single
         Dim output As String = ""
         Dim ftstep As Single = 0.5
-        Dim ft As Boolean = False
+        Dim metres As Boolean = False
         ' getlen has already turned metre entries into feet, so the metre values are read again
         ' from the boxes here. The step is then 0.2 m, or 0.1 m when the span is 2 or less.
         If txt = "metres" Then
-            ft = True
+            metres = True
             mmin = Val(TextBox1minlen.Text)
             mmax = Val(TextBox1maxlen.Text)
             ftstep = 0.2
@@ -188,7 +188,7 @@ Public Class Form_FDlen
             count = 0
             f0 = d
             ' The solver takes the length in feet. For example, 10 m / 0.3048 gives 32.8 ft.
-            If ft Then f0 = f0 / 0.3048
+            If metres Then f0 = f0 / 0.3048
             For i = 0 To ae.cnt
                 ' The entry is cleared first, so a rejected frequency leaves "" and is left out of
                 ' the listing.
@@ -223,9 +223,9 @@ Public Class Form_FDlen
             Next
             ' match runs from 2 to 1 + ae.cnt, which is the number of stored frequencies.
             If count >= match Then
-                Dim feet As String = f0.ToString & " ft"
-                If ft Then feet = d.ToString & " m"
-                output &= " " & count.ToString & " " & ae.l2 & ", feeder " & feet & vbCrLf
+                Dim lentext As String = f0.ToString & " ft"
+                If metres Then lentext = d.ToString & " m"
+                output &= " " & count.ToString & " " & ae.l2 & ", feeder " & lentext & vbCrLf
                 For i = 0 To 9
                     If dmatch(i) <> "" Then output &= dmatch(i)
                 Next
@@ -267,25 +267,25 @@ Public Class Form_FDlen
     Private Function getlen(ByRef tb As TextBox, ByRef lb As Label) As Single
         Dim s As String = tb.Text.Trim.ToLower
         If s = "" Then tb.Text = "0" : Return 0
-        Dim feet As Integer = s.IndexOf("'")
-        Dim inch As Integer = s.IndexOf("f")
-        Dim mtres As Integer = s.IndexOf("m")
+        Dim apos As Integer = s.IndexOf("'")
+        Dim fpos As Integer = s.IndexOf("f")
+        Dim mpos As Integer = s.IndexOf("m")
         Dim mf As Single
-        If feet < 0 And inch < 0 And mtres < 0 Then
+        If apos < 0 And fpos < 0 And mpos < 0 Then
             mf = Val(s)
             If mf <= 0 Then GoTo por
-        ElseIf feet > 0 And inch < 0 And mtres < 0 Then
-            tb.Text = Mid(s, 1, feet).Trim
+        ElseIf apos > 0 And fpos < 0 And mpos < 0 Then
+            tb.Text = Mid(s, 1, apos).Trim
             mf = Val(tb.Text)
             If mf <= 0 Then GoTo por
             lb.Text = "feet"
-        ElseIf feet < 0 And inch > 0 And mtres < 0 Then
-            tb.Text = Mid(s, 1, inch).Trim
+        ElseIf apos < 0 And fpos > 0 And mpos < 0 Then
+            tb.Text = Mid(s, 1, fpos).Trim
             mf = Val(tb.Text)
             If mf <= 0 Then GoTo por
             lb.Text = "feet"
-        ElseIf feet < 0 And inch < 0 And mtres > 0 Then
-            tb.Text = Mid(s, 1, mtres).Trim
+        ElseIf apos < 0 And fpos < 0 And mpos > 0 Then
+            tb.Text = Mid(s, 1, mpos).Trim
             mf = Val(tb.Text)
             If mf <= 0 Then GoTo por
             lb.Text = "metres"

@@ -257,7 +257,7 @@ bye:
     ''' markers give -1.
     ''' </summary>
     Private Function getlen(ByRef tb As TextBox, ByRef lb As Label) As Single
-        Dim i, j, k As Integer
+        Dim apos, fpos, mpos As Integer
         Dim str As String
         Dim ss As Single
         str = tb.Text.Trim.ToLower
@@ -265,28 +265,28 @@ bye:
             tb.Text = "0"
             Return 0
         End If
-        i = str.IndexOf("'")
-        j = str.IndexOf("f")
-        k = str.IndexOf("m")
-        If i < 0 And j < 0 And k < 0 Then
+        apos = str.IndexOf("'")
+        fpos = str.IndexOf("f")
+        mpos = str.IndexOf("m")
+        If apos < 0 And fpos < 0 And mpos < 0 Then
             ss = CSng(Val(str))
             If ss > 0 Then GoTo bye
             GoTo bad
         End If
-        If i > 0 And j < 0 And k < 0 Then
-            tb.Text = Mid(str, 1, i).Trim
+        If apos > 0 And fpos < 0 And mpos < 0 Then
+            tb.Text = Mid(str, 1, apos).Trim
             ss = CSng(Val(tb.Text))
             If ss > 0 Then lb.Text = "feet" : GoTo bye
             GoTo bad
         End If
-        If i < 0 And j > 0 And k < 0 Then
-            tb.Text = Mid(str, 1, j).Trim
+        If apos < 0 And fpos > 0 And mpos < 0 Then
+            tb.Text = Mid(str, 1, fpos).Trim
             ss = CSng(Val(tb.Text))
             If ss > 0 Then lb.Text = "feet" : GoTo bye
             GoTo bad
         End If
-        If i < 0 And j < 0 And k > 0 Then
-            tb.Text = Mid(str, 1, k).Trim
+        If apos < 0 And fpos < 0 And mpos > 0 Then
+            tb.Text = Mid(str, 1, mpos).Trim
             ss = CSng(Val(tb.Text))
             If ss > 0 Then lb.Text = "metres" : GoTo bye
             GoTo bad
