@@ -446,10 +446,10 @@ get_fin:
                     Dim s As String = Math.Round(z.f, 2).ToString + "Mhz   Z:" + CInt(z.r).ToString
                     ' A negative value already carries its minus sign, so only positive ones get
                     ' "+".
-                    If z.z < 0.0 Then
-                        s = s + CInt(z.z).ToString
+                    If z.x < 0.0 Then
+                        s = s + CInt(z.x).ToString
                     Else
-                        s = s + "+" + CInt(z.z).ToString
+                        s = s + "+" + CInt(z.x).ToString
                     End If
                     Dim toolStripItem As New ToolStripMenuItem(s)
                     ' Tags start at 1 so that a missing tag (0) is told apart from the first
@@ -499,7 +499,7 @@ get_fin:
                         Dim z As fread.zline = ae.zlinez(iret)
                         TextBoxfr.Text = z.f.ToString(CultureInfo.InvariantCulture)
                         TextBoxr.Text = z.r.ToString(CultureInfo.InvariantCulture)
-                        TextBoxX.Text = z.z.ToString(CultureInfo.InvariantCulture)
+                        TextBoxX.Text = z.x.ToString(CultureInfo.InvariantCulture)
                         If GroupBoxUser.Visible Then
                             GroupBoxUser.Text = Val(TextBoxfr.Text).ToString + "Mhz"
                             Label10.Text = ""

@@ -194,7 +194,7 @@ Public Class Form_FDlen
                 ' the listing.
                 dmatch(i) = ""
                 Dim b As fread.zline = ae.zlinez(i)
-                re = b.r : x = b.z : f2 = b.f
+                re = b.r : x = b.x : f2 = b.f
                 l.makRG(f2)
                 Dim c As complex.ccomplex = l.ztc(f0, New complex.ccomplex(re, x), t)
                 Dim rin As Single = c.Real, xin As Single = c.Imaginary

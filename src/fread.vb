@@ -6,7 +6,7 @@ Module fread
     Public Structure zline
         Dim f As Single
         Dim r As Single
-        Dim z As Single
+        Dim x As Single
     End Structure
     Public Structure aentry
         Dim l1 As String
@@ -112,7 +112,7 @@ Module fread
                             Return "Err line" & lnn.ToString
                         End If
                         zz.r = r
-                        zz.z = iz
+                        zz.x = iz
                         If zz.r < 0 OrElse zz.f < 1.0F Then
                             ff.Close()
                             Return "Err line" & lnn.ToString

@@ -41,7 +41,7 @@ Public Class RuleTests
         Assert.Equal("End of File" & vbCrLf, fread.rdall("a.dat"))
         Assert.Equal({"# kept"}, fread.zlines.Select(Function(a) a.l2))
         Dim p = fread.zlines(0).zlinez(0)
-        Assert.Equal({7.0F, 50.0F, -20.0F}, {p.f, p.r, p.z})
+        Assert.Equal({7.0F, 50.0F, -20.0F}, {p.f, p.r, p.x})
         Assert.Equal(2, fread.zlines(0).cnt)
 
         File.WriteAllLines("b.dat", {"# a", "no second header"})
