@@ -219,7 +219,7 @@ Public Class Form1
                 fread.rcables()
                 'complete read
             Catch ex As Exception
-                Dim Result As Windows.Forms.DialogResult = MessageBox.Show(
+                MessageBox.Show(
                                 "Can't read lineZcables2.dat " & vbCrLf,
                                 "Error Detected in file",
                                 MessageBoxButtons.OK
@@ -466,11 +466,9 @@ get_fin:
     End Sub
 
     Private Sub TextBoxvf_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBoxvf.MouseDown
-        Dim dlg As DialogResult
-
         If GroupBoxUser.Visible Then Exit Sub
         If e.Button <> System.Windows.Forms.MouseButtons.Right Then Exit Sub
-        dlg = Form_VF.ShowDialog(Me)
+        Form_VF.ShowDialog(Me)
     End Sub
 
     Private Sub TextBoxlineimp_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBoxlineimp.MouseDown

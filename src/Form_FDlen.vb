@@ -158,7 +158,6 @@ Public Class Form_FDlen
         Dim count As Integer
         Dim d As Single
         Dim u As Single
-        Dim re, x As Single
         Dim output As String = ""
         Dim ftstep As Single = 0.5
         Dim metres As Boolean = False
@@ -194,9 +193,9 @@ Public Class Form_FDlen
                 ' the listing.
                 dmatch(i) = ""
                 Dim b As fread.zline = ae.zlinez(i)
-                re = b.r : x = b.x : f2 = b.f
+                f2 = b.f
                 l.makRG(f2)
-                Dim c As complex.ccomplex = l.ztc(f0, New complex.ccomplex(re, x), t)
+                Dim c As complex.ccomplex = l.ztc(f0, New complex.ccomplex(b.r, b.x), t)
                 Dim rin As Single = c.Real, xin As Single = c.Imaginary
                 Dim zx As Single = Math.Sqrt(rin * rin + xin * xin)
                 ' All four "Any" buttons share one group with "Test all", so at most one limit can
@@ -241,11 +240,9 @@ Public Class Form_FDlen
             If complex.ccomplex.ierr Then output = "" : Exit Do
         Loop
         If output = "" Then
-            Dim ou As String = "No results"
             Dim w As String = "Nothing"
             If complex.ccomplex.ierr Then w = "Error"
-            Dim button As MessageBoxButtons = MessageBoxButtons.OK
-            Dim result As DialogResult = MessageBox.Show(ou, w, button)
+            MessageBox.Show("No results", w, MessageBoxButtons.OK)
         Else
             f1.TextBox1.Clear()
             f1.TextBox1.AppendText(ae.l2 & vbCrLf)

@@ -153,7 +153,7 @@ bye:
     Private Sub ButtonTry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTry.Click
         Dim i, j, nh As Integer
         Dim nth, ntl As Integer
-        Dim n, xx As Integer
+        Dim n As Integer
         Dim nf As Single
         Dim lamb, lamb1, lamb2, vfx, z, z1, z2 As Single
 
@@ -166,8 +166,7 @@ bye:
         lamb1 = CSng(lngh / 0.5 / lamb)
         lamb2 = CSng(lngh / 0.95 / lamb)
         Dim MHList1 As List(Of Single) = New List(Of Single)
-        xx = CInt(Int(lamb2))
-        For n = xx To CInt(Int(lamb1))
+        For n = CInt(Int(lamb2)) To CInt(Int(lamb1))
 
             ' atanh gives the phase only modulo pi, so each whole count n of half wavelengths is
             ' tried in turn.

@@ -35,7 +35,6 @@ Module fread
         Dim ff As New IO.StreamReader(f)
         Using ff
             Dim s As String
-            Dim i As Integer
             Dim lnn As Integer
             s = ""
             Do
@@ -135,9 +134,7 @@ Module fread
 
     End Function
     Friend Function rcables() As String
-        Dim d() As Char = {" "c}
-        Dim dz(0) As Char
-        dz(0) = ","c
+        Dim dz() As Char = {","c}
         Dim col As New Collection
         Dim del As detcable
         ' Relative path, resolved against the working directory. detcol is not cleared, so a

@@ -14,25 +14,21 @@ Public Class solver
                    , ByRef Zinput As complex.ccomplex, ByRef adloss As Single) ' single line given z0 input
         complex.ccomplex.ierr = False
         Dim c1 As complex.ccomplex
-        Dim llft As Single
-        ' A negative length undoes the transform of the same positive length; loss uses the
-        ' magnitude.
-        llft = llen
         Dim jval As Single
         ' 983.571056/fr is the free-space wavelength in feet for fr in MHz. At 14 MHz and vf 0.66,
         ' jval = 2π/46.37 ≈ 0.1355 rad per foot.
         jval = 2 * Math.PI / (vf * (983.571056430446 / fr))
-        loss = Math.Abs(llft) * losat / 100.0F
+        ' A negative length undoes the transform of the same positive length; loss uses the
+        ' magnitude.
+        loss = Math.Abs(llen) * losat / 100.0F
         Dim cc As Single
         cc = NEPER * 100.0F
-        Dim dd As Single
-        dd = jval
         Dim cp As Single
         ' Converts dB per 100 feet to nepers per foot: 1.8 / 868.59 ≈ 0.00207.
         cp = losat / cc
         Dim p1 As complex.ccomplex
-        p1 = New complex.ccomplex(cp, dd)
-        c1 = llft * p1
+        p1 = New complex.ccomplex(cp, jval)
+        c1 = llen * p1
         Dim vb As complex.ccomplex
         Dim va As complex.ccomplex
         vb = Zload * complex.cosh(c1) + zom * complex.sinh(c1)
@@ -123,22 +119,16 @@ Public Class solver
     End Sub
     Friend Function ztc(ByVal lft As Single, ByVal Zload As complex.ccomplex, ByRef addloss As Single) As complex.ccomplex
 
-        Dim llft As Single
         Dim ab As Single
-        llft = lft
         Dim jval As Single
         jval = 2 * Math.PI / (nvf * (983.571056430446 / Frq))
         ' Attenuation comes from the fitted model, not from gamma.Real.
         ab = ka * d1 + kb * d2 * Math.Sqrt(Frq) + kc * d3 * Frq
-        loss = Math.Abs(llft) * NEPER * ab
-        Dim dd As Single
-        dd = jval
-        Dim cp As Single
-        cp = ab
+        loss = Math.Abs(lft) * NEPER * ab
         Dim p1 As complex.ccomplex
-        p1 = New complex.ccomplex(cp, dd)
+        p1 = New complex.ccomplex(ab, jval)
         Dim c1 As complex.ccomplex
-        c1 = llft * p1
+        c1 = lft * p1
         Dim vb As complex.ccomplex
         Dim va As complex.ccomplex
         vb = Zload * complex.cosh(c1) + Zo * complex.sinh(c1)

@@ -4,9 +4,7 @@ Namespace My
 
         Private Sub MyApplication_UnhandledException(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
             Dim pos As Integer
-            Dim result As MsgBoxResult
             Dim message As String
-            Dim style As MsgBoxStyle = MsgBoxStyle.Critical
             message = e.Exception.ToString()
             ' Keeps the text before the first " in ", dropping the located stack frames. A match
             ' within the first ten characters is ignored.
@@ -15,7 +13,7 @@ Namespace My
                 message = Mid(message, 1, pos)
             End If
             message &= vbCrLf & "This program has stopped working."
-            result = MsgBox(message, style, "Error")
+            MsgBox(message, MsgBoxStyle.Critical, "Error")
             ' Closes the application after the message box.
             e.ExitApplication = True
         End Sub
