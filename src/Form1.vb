@@ -351,7 +351,7 @@ end_error:
 ' Metres are turned into apos for the solver, e.g. 30.48 m / 0.3048 = 100 apos.
 get_fin:
         If lb.Text = "metres" Then
-            slen = slen / 0.3048  '1 foot = 0.3048 metres
+            slen = slen / METRE3048  '1 foot = 0.3048 metres
         End If
         Return slen
     End Function
