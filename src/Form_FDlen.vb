@@ -2,7 +2,7 @@ Public Class Form_FDlen
     Friend Shared ae As fread.aentry
 
     Private rmin, rmax, xmin, xmax, zmin, zmax, dbmax, Z As Single
-    Private minlen, maxlen, VF, l1, l10, l100, fk0, fk1, fk2 As Single
+    Private minlen, maxlen, VF, l1, l10, l100 As Single
     Private match As Integer
 
     Private Sub ContextMenuStrip1_ItemClicked(ByVal sender As Object,
@@ -146,10 +146,10 @@ Public Class Form_FDlen
             Return
         End If
         Labelerr.Visible = False
-        di(minlen, maxlen, Label12.Text)
+        listlengths(minlen, maxlen, Label12.Text)
     End Sub
 
-    Sub di(mmin As Single, mmax As Single, txt As String)
+    Sub listlengths(mmin As Single, mmax As Single, txt As String)
         Dim f1 As New Form_Text
         ' The shared error flag is cleared first, so an earlier failure cannot abort this run.
         complex.ccomplex.ierr = False
