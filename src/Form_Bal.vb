@@ -64,7 +64,7 @@ Public Class Form_Bal
       If CheckBox1.Checked Then
         ' Equals 120 * vf * acosh(d/r). With the defaults, 101.6/1.3 = 78.2 and acosh = 5.05, so Z
         ' = 120 * 0.97 * 5.05, about 588 ohms.
-        Z = 120 / ((1 / vf)) * acosh(d / r)
+        Z = 120 / (1 / vf) * acosh(d / r)
       Else
         Z = Math.Sqrt(c0 / b) 'dwight p119. same as starform from c0 & l0 assuming losses negligible
         vf = 0
