@@ -348,7 +348,7 @@ end_error:
         tb.Text = "Error"
         Return -1.0F
 
-' Metres are turned into apos for the solver, e.g. 30.48 m / 0.3048 = 100 apos.
+' Metres are turned into feet for the solver, e.g. 30.48 m / 0.3048 = 100 feet.
 get_fin:
         If lb.Text = "metres" Then
             slen = slen / METRE3048  '1 foot = 0.3048 metres
